@@ -61,6 +61,11 @@ Partial Public Class frmPrincipal
         End Select
     End Function
 
+    Private Sub PantallaInicial()
+        ' HaRegistrado is set by the caller before the form is shown.
+        lblTipoReg.Text = GetDatosTPV(If(HaRegistrado, 1, 0))
+    End Sub
+
     Private Sub frmPrincipal_Load(sender As System.Object,
                                   e As System.EventArgs) _
                                 Handles MyBase.Load

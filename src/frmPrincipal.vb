@@ -35,14 +35,17 @@ Partial Public Class frmPrincipal
         InitializeComponent()
 
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
-        _ColorJALLEVAN = Color.FromArgb(A.Cte.ColorJALLEVAN_R, A.Cte.ColorJALLEVAN_G, A.Cte.ColorJALLEVAN_B, A.Cte.ColorJALLEVAN_A).ToArgb
-        _ColorLetras = Color.FromArgb(A.Cte.ColorLetras_R, A.Cte.ColorLetras_G, A.Cte.ColorLetras_B, A.Cte.ColorLetras_A).ToArgb
+        _ColorJALLEVAN = Color.FromArgb(A.Cte.ColorJALLEVAN_A, A.Cte.ColorJALLEVAN_R, A.Cte.ColorJALLEVAN_G, A.Cte.ColorJALLEVAN_B).ToArgb
+        _ColorLetras = Color.FromArgb(A.Cte.ColorLetras_A, A.Cte.ColorLetras_R, A.Cte.ColorLetras_G, A.Cte.ColorLetras_B).ToArgb
         _NombreProg = ""
 
         _conectadoBD = _con
         _disco = disco
         _proc = proc
         _NombreProg = procAzure
+        ' frmPrincipal.2.vb reads what is stored here under its own names.
+        Me.con = _conectadoBD : Me.Disco = _disco : CarpetaPaso = _proc : Me.ProcAzure = _NombreProg
+        Color1 = _ColorJALLEVAN : Color2 = _ColorLetras
         ' These two calls come after the connection, disk and procedure names are stored, so
         ' anything they read from those fields is already set.
         NombreInstituto() 'Saco el nombre del instituto
@@ -57,6 +60,7 @@ Partial Public Class frmPrincipal
         ' were stored above.
         _ColorRed = New Redimensionar.Colorear(_conectadoBD, _disco, _proc)
         _ColorRed.ColorearFormulario(Me)
+        objcol = _ColorRed
     End Sub
 
     ''' <summary>
@@ -69,14 +73,17 @@ Partial Public Class frmPrincipal
         InitializeComponent()
 
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
-        _ColorJALLEVAN = Color.FromArgb(A.Cte.ColorJALLEVAN_R, A.Cte.ColorJALLEVAN_G, A.Cte.ColorJALLEVAN_B, A.Cte.ColorJALLEVAN_A).ToArgb
-        _ColorLetras = Color.FromArgb(A.Cte.ColorLetras_R, A.Cte.ColorLetras_G, A.Cte.ColorLetras_B, A.Cte.ColorLetras_A).ToArgb
+        _ColorJALLEVAN = Color.FromArgb(A.Cte.ColorJALLEVAN_A, A.Cte.ColorJALLEVAN_R, A.Cte.ColorJALLEVAN_G, A.Cte.ColorJALLEVAN_B).ToArgb
+        _ColorLetras = Color.FromArgb(A.Cte.ColorLetras_A, A.Cte.ColorLetras_R, A.Cte.ColorLetras_G, A.Cte.ColorLetras_B).ToArgb
         _NombreProg = ""
         Dim _cAZ As ConexionBD.ConexionBD = ConexionBD.ConexionBD.AbrirConexion
         _conectadoBD = _cAZ.conexion
         _disco = A.pz.NombreDisco
         _proc = A.pz.NombreProc
         _NombreProg = A.pz.NombreProcAzure
+        ' frmPrincipal.2.vb reads what is stored here under its own names.
+        Me.con = _conectadoBD : Me.Disco = _disco : CarpetaPaso = _proc : Me.ProcAzure = _NombreProg
+        Color1 = _ColorJALLEVAN : Color2 = _ColorLetras
         NombreInstituto() 'Saco el nombre del instituto
         _NombreBBDD = obtenerNombreBD()
 
@@ -85,6 +92,12 @@ Partial Public Class frmPrincipal
 
         _ColorRed = New Redimensionar.Colorear(_conectadoBD, _disco, _proc)
         _ColorRed.ColorearFormulario(Me)
+        objcol = _ColorRed
+    End Sub
+
+    Private Sub NombreInstituto()
+        'Saco el nombre del instituto: el de la base de datos de la conexión
+        Me.Text = Me.Text & " - " & obtenerNombreBD()
     End Sub
 
     Private Sub frmPrincipal_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
