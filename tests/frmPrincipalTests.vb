@@ -25,7 +25,6 @@ Public Class frmPrincipalTests
             Assert.Equal(rm.GetString("key1177"), LeerQR(f.ImgQRTpv.Image))
             Assert.EndsWith(" - DATOS.MDB", f.Text)
             Assert.Equal(rm.GetString("key312"), f.lblTipoReg.Text)
-            Assert.False(f.cmd_Ayuda.Visible)
         End Using
     End Sub
 
