@@ -19,9 +19,16 @@ Public Class frmPrincipalTests
         Return New BarcodeReader().Decode(CType(imagen, Bitmap)).Text
     End Function
 
+    ' The QR's foreground, A.Cte's opaque black, read inside the top-left finder pattern: 4 modules
+    ' of margin, 2 pixels a module.
+    Private Shared Function TintaQR(imagen As Image) As Integer
+        Return CType(imagen, Bitmap).GetPixel(9, 9).ToArgb
+    End Function
+
     <Fact>
     Public Sub AbreConLaConexionDelLlamador()
         Using f = Abrir("prog")
+            Assert.Equal(Color.Black.ToArgb, TintaQR(f.ImgQRTpv.Image))
             Assert.Equal(rm.GetString("key1177"), LeerQR(f.ImgQRTpv.Image))
             Assert.EndsWith(" - DATOS.MDB", f.Text)
             Assert.Equal(rm.GetString("key312"), f.lblTipoReg.Text)
@@ -36,6 +43,7 @@ Public Class frmPrincipalTests
         Using f As New frmPrincipal()
             f.Show()
             Assert.Equal("CENTRO.MDB", f.obtenerNombreBD())
+            Assert.Equal(Color.Black.ToArgb, TintaQR(f.ImgQRTpv.Image))
             Assert.Equal(rm.GetString("key1177"), LeerQR(f.ImgQRTpv.Image))
         End Using
     End Sub
