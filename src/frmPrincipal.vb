@@ -43,7 +43,7 @@ Partial Public Class frmPrincipal
         _disco = disco
         _proc = proc
         _NombreProg = procAzure
-        ' frmPrincipal.2.vb reads what is stored here under its own names.
+        ' frmPrincipal.Contenido.vb reads what is stored here under its own names.
         Me.con = _conectadoBD : Me.Disco = _disco : CarpetaPaso = _proc : Me.ProcAzure = _NombreProg
         Color1 = _ColorJALLEVAN : Color2 = _ColorLetras
         ' These two calls come after the connection, disk and procedure names are stored, so
@@ -81,7 +81,7 @@ Partial Public Class frmPrincipal
         _disco = A.pz.NombreDisco
         _proc = A.pz.NombreProc
         _NombreProg = A.pz.NombreProcAzure
-        ' frmPrincipal.2.vb reads what is stored here under its own names.
+        ' frmPrincipal.Contenido.vb reads what is stored here under its own names.
         Me.con = _conectadoBD : Me.Disco = _disco : CarpetaPaso = _proc : Me.ProcAzure = _NombreProg
         Color1 = _ColorJALLEVAN : Color2 = _ColorLetras
         NombreInstituto() 'Saco el nombre del instituto
