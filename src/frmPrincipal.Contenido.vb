@@ -10,15 +10,9 @@ Imports Redimensionar.imagenes
 Partial Public Class frmPrincipal
     Inherits System.Windows.Forms.Form
 
-    Dim Color1 As Integer
-    Dim Color2 As Integer
-    Dim con As OleDb.OleDbConnection
-    Dim Disco As String
     Dim CarpetaPaso As String
     Dim CarpetaPasoServidor As String
     Dim ProcAzure As String
-
-    Dim objcol As Redimensionar.Colorear
 
     Private Shared m_vb6FormDefInstance As frmPrincipal
 
@@ -39,7 +33,7 @@ Partial Public Class frmPrincipal
                 ' Built only for case 1, on every call, from the form's own connection and
                 ' folders.
                 Dim U As New Utilidades.Utilidades1 _
-            (con, Disco, CarpetaPaso, rm.GetString("key51"), Application.StartupPath)
+            (_conectadoBD, _disco, CarpetaPaso, rm.GetString("key51"), Application.StartupPath)
                 If U.LicCompleta() = True Then GetDatosTPV = rm.GetString("key366")
                 If ProcAzure.Contains(ss("key329")) Then GetDatosTPV = rm.GetString("key383")
 
@@ -69,7 +63,7 @@ Partial Public Class frmPrincipal
     Private Sub frmPrincipal_Load(sender As System.Object,
                                   e As System.EventArgs) _
                                 Handles MyBase.Load
-        Me.BackColor = objcol.ObtenerColor_Barras
+        Me.BackColor = _ColorRed.ObtenerColor_Barras
 
         PantallaInicial()
         Panel5.Height = My.Resources.key380
@@ -172,9 +166,9 @@ Partial Public Class frmPrincipal
         ' of reaching the message box.
         encoder.QRCodeScale = Integer.Parse(My.Resources.key464)
         encoder.QRCodeVersion = My.Resources.key468
-        ' Color1 and Color2 are read as ARGB integers for the background and foreground.
-        encoder.QRCodeBackgroundColor = System.Drawing.Color.FromArgb(Color1)
-        encoder.QRCodeForegroundColor = System.Drawing.Color.FromArgb(Color2)
+        ' _ColorJALLEVAN and _ColorLetras are read as ARGB integers for the background and foreground.
+        encoder.QRCodeBackgroundColor = System.Drawing.Color.FromArgb(_ColorJALLEVAN)
+        encoder.QRCodeForegroundColor = System.Drawing.Color.FromArgb(_ColorLetras)
 
         Try
 
@@ -198,7 +192,7 @@ Partial Public Class frmPrincipal
                                    Handles cmdCondiciones.Click
         ' A new modeless terms window opens on every click.
         Dim c As New CondicionesUso.frmPrincipalTPV _
-            (con, Disco, CarpetaPaso)
+            (_conectadoBD, _disco, CarpetaPaso)
         c.Show()
     End Sub
 
@@ -206,7 +200,7 @@ Partial Public Class frmPrincipal
                                   e As System.EventArgs) _
                                     Handles cmdRegistro.Click
         Dim r As New Inicio.frm_RegistroAZ _
-            (con, Disco, CarpetaPaso, CarpetaPasoServidor,
+            (_conectadoBD, _disco, CarpetaPaso, CarpetaPasoServidor,
              My.Resources.key476)
 
         ' When the registration dialog returns the expected result, this form sets its own
@@ -291,21 +285,21 @@ Partial Public Class frmPrincipal
 
     ''' <summary>
     ''' Returns one piece of the DataSource file name, split on ss("key302"). If the connection
-    ''' string holds either marker, con.Database is returned instead. The result is always
+    ''' string holds either marker, _conectadoBD.Database is returned instead. The result is always
     ''' uppercase.
     ''' </summary>
     Public Function obtenerNombreBD() As String
         Dim cc As String = ""
 
 
-        cc = Split(Path.GetFileName(con.DataSource), ss("key302"),
+        cc = Split(Path.GetFileName(_conectadoBD.DataSource), ss("key302"),
                    My.Resources.key552, My.Resources.key556)(My.Resources.key560)
 
         ' The connection string is lowercased first, so each marker matches only if it is written
         ' in lowercase.
-        If LCase(con.ConnectionString).Contains(rm.GetString("key1399")) _
-            Or LCase(con.ConnectionString).Contains(rm.GetString("key1408")) Then
-            cc = con.Database
+        If LCase(_conectadoBD.ConnectionString).Contains(rm.GetString("key1399")) _
+            Or LCase(_conectadoBD.ConnectionString).Contains(rm.GetString("key1408")) Then
+            cc = _conectadoBD.Database
         End If
         obtenerNombreBD = UCase(cc)
     End Function

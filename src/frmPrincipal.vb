@@ -17,8 +17,6 @@ Partial Public Class frmPrincipal
     Private _ColorLetras As Integer
     Private _conectadoBD As OleDbConnection
     Private _disco As String
-    Private _proc As String
-    Private _NombreProg As String
     Private _NombreBBDD As String
     Private _ColorRed As Colorear
     Private Shared _frPrincipal As frmPrincipal
@@ -37,15 +35,11 @@ Partial Public Class frmPrincipal
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
         _ColorJALLEVAN = Color.FromArgb(A.Cte.ColorJALLEVAN_A, A.Cte.ColorJALLEVAN_R, A.Cte.ColorJALLEVAN_G, A.Cte.ColorJALLEVAN_B).ToArgb
         _ColorLetras = Color.FromArgb(A.Cte.ColorLetras_A, A.Cte.ColorLetras_R, A.Cte.ColorLetras_G, A.Cte.ColorLetras_B).ToArgb
-        _NombreProg = ""
 
         _conectadoBD = _con
         _disco = disco
-        _proc = proc
-        _NombreProg = procAzure
-        ' frmPrincipal.Contenido.vb reads what is stored here under its own names.
-        Me.con = _conectadoBD : Me.Disco = _disco : CarpetaPaso = _proc : Me.ProcAzure = _NombreProg
-        Color1 = _ColorJALLEVAN : Color2 = _ColorLetras
+        CarpetaPaso = proc
+        Me.ProcAzure = procAzure
         ' These two calls come after the connection, disk and procedure names are stored, so
         ' anything they read from those fields is already set.
         NombreInstituto() 'Saco el nombre del instituto
@@ -58,9 +52,8 @@ Partial Public Class frmPrincipal
 
         ' Colouring comes after resizing and needs the same connection, disk and procedure that
         ' were stored above.
-        _ColorRed = New Redimensionar.Colorear(_conectadoBD, _disco, _proc)
+        _ColorRed = New Redimensionar.Colorear(_conectadoBD, _disco, CarpetaPaso)
         _ColorRed.ColorearFormulario(Me)
-        objcol = _ColorRed
     End Sub
 
     ''' <summary>
@@ -75,24 +68,19 @@ Partial Public Class frmPrincipal
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
         _ColorJALLEVAN = Color.FromArgb(A.Cte.ColorJALLEVAN_A, A.Cte.ColorJALLEVAN_R, A.Cte.ColorJALLEVAN_G, A.Cte.ColorJALLEVAN_B).ToArgb
         _ColorLetras = Color.FromArgb(A.Cte.ColorLetras_A, A.Cte.ColorLetras_R, A.Cte.ColorLetras_G, A.Cte.ColorLetras_B).ToArgb
-        _NombreProg = ""
         Dim _cAZ As ConexionBD.ConexionBD = ConexionBD.ConexionBD.AbrirConexion
         _conectadoBD = _cAZ.conexion
         _disco = A.pz.NombreDisco
-        _proc = A.pz.NombreProc
-        _NombreProg = A.pz.NombreProcAzure
-        ' frmPrincipal.Contenido.vb reads what is stored here under its own names.
-        Me.con = _conectadoBD : Me.Disco = _disco : CarpetaPaso = _proc : Me.ProcAzure = _NombreProg
-        Color1 = _ColorJALLEVAN : Color2 = _ColorLetras
+        CarpetaPaso = A.pz.NombreProc
+        ProcAzure = A.pz.NombreProcAzure
         NombreInstituto() 'Saco el nombre del instituto
         _NombreBBDD = obtenerNombreBD()
 
         Dim _r As New Redimensionar.Redimensionar
         _r.CambiarTamaño(Me, Me.Width, Me.Height, Screen.PrimaryScreen.WorkingArea.Width, Screen.PrimaryScreen.WorkingArea.Height)
 
-        _ColorRed = New Redimensionar.Colorear(_conectadoBD, _disco, _proc)
+        _ColorRed = New Redimensionar.Colorear(_conectadoBD, _disco, CarpetaPaso)
         _ColorRed.ColorearFormulario(Me)
-        objcol = _ColorRed
     End Sub
 
     Private Sub NombreInstituto()
