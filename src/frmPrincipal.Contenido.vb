@@ -182,7 +182,7 @@ Partial Public Class frmPrincipal
 
             End If
         Catch ex As Exception
-            Dim result As MsgBoxResult = MsgBox(ex.Message, My.Resources.key472)
+            MsgBox(ex.Message, My.Resources.key472)
             Return
         End Try
     End Sub
@@ -230,15 +230,14 @@ Partial Public Class frmPrincipal
                         Label1.Text, rm.GetString("key1233"), "",
                         My.Resources.key500, My.Resources.key504, My.Resources.key508)) & rm.GetString("key1236"))
         Else
-            Dim result As MsgBoxResult =
-                MsgBox(rm.GetString("key1247") &
-                       LCase(Replace(Label1.Text,
-                                     rm.GetString("key1233"), "",
-                                     My.Resources.key524, My.Resources.key528, My.Resources.key532)) &
-                       rm.GetString("key1282") &
-                       Application.StartupPath &
-                       rm.GetString("key1323"), My.Resources.key548,
-                       rm.GetString("key1338"))
+            MsgBox(rm.GetString("key1247") &
+                   LCase(Replace(Label1.Text,
+                                 rm.GetString("key1233"), "",
+                                 My.Resources.key524, My.Resources.key528, My.Resources.key532)) &
+                   rm.GetString("key1282") &
+                   Application.StartupPath &
+                   rm.GetString("key1323"), My.Resources.key548,
+                   rm.GetString("key1338"))
         End If
     End Sub
 

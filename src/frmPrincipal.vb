@@ -68,8 +68,7 @@ Partial Public Class frmPrincipal
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
         _ColorJALLEVAN = Color.FromArgb(A.Cte.ColorJALLEVAN_A, A.Cte.ColorJALLEVAN_R, A.Cte.ColorJALLEVAN_G, A.Cte.ColorJALLEVAN_B).ToArgb
         _ColorLetras = Color.FromArgb(A.Cte.ColorLetras_A, A.Cte.ColorLetras_R, A.Cte.ColorLetras_G, A.Cte.ColorLetras_B).ToArgb
-        Dim _cAZ As ConexionBD.ConexionBD = ConexionBD.ConexionBD.AbrirConexion
-        _conectadoBD = _cAZ.conexion
+        _conectadoBD = ConexionBD.ConexionBD.AbrirConexion.conexion
         _disco = A.pz.NombreDisco
         CarpetaPaso = A.pz.NombreProc
         ProcAzure = A.pz.NombreProcAzure
